@@ -84,36 +84,53 @@ Partial Public Class Tabulato_Titoli
     Private Sub messaggio()
         MsgBox("Funzionalità ancora non attiva", MsgBoxStyle.Exclamation, "Obvivo (Demo) - Tabulato Titoli")
     End Sub
-    Private Sub CambiaImpostazioniColoriToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub CambiaImpostazioniColoriToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CambiaImpostazioniColoriToolStripMenuItem.Click
         messaggio()
     End Sub
 
 
-    Private Sub CopiaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub CopiaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CopiaToolStripMenuItem.Click
         messaggio()
     End Sub
 
-    Private Sub IncollaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub IncollaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles IncollaToolStripMenuItem.Click
         messaggio()
     End Sub
 
-    Private Sub CambiaImpostazioniColonneToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub CambiaImpostazioniColonneToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CambiaImpostazioniColonneToolStripMenuItem.Click
         messaggio()
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Scadenza_Sospensioni.ShowDialog()
     End Sub
-    Private Sub DataGridView1_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub DataGridView1_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
             ContextMenuStrip1.Show(DataGridView1, e.Location)
             ' The menu is shown twice, and this second call at the screen cursor position decides
             ' where it stays.
             ContextMenuStrip1.Show(Cursor.Position)
+        ElseIf e.Button = Windows.Forms.MouseButtons.Left And e.RowIndex >= 0 Then
+            With DataGridView1
+                ' The previous row gets its plain colours back before the clicked one is shown.
+                If memory_row_color < .Rows.Count Then
+                    .Rows(memory_row_color).DefaultCellStyle.BackColor = Color.White
+                    .Rows(memory_row_color).DefaultCellStyle.ForeColor = Color.Black
+                End If
+                memory_row_color = e.RowIndex
+                memory_cell_color = e.ColumnIndex
+                cella_corrente()
+                ' A data row's document icon opens the documents window for that row. PDF reads
+                ' the current row when it is built, so each click gets a new window.
+                If e.ColumnIndex = 14 And Not .Rows(e.RowIndex).IsNewRow Then
+                    Dim documenti As New PDF
+                    documenti.Show()
+                End If
+            End With
         End If
     End Sub
 
-    Private Sub InviaEmailToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub InviaEmailToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles InviaEmailToolStripMenuItem.Click
         ' A 20th column is a selection column left from an earlier choice. It is removed first so
         ' that only one selection column exists and index 19 stays correct.
         If DataGridView1.Columns.Count = 20 Then
@@ -122,13 +139,13 @@ Partial Public Class Tabulato_Titoli
         invio("Email")
     End Sub
 
-    Private Sub InviaSMSToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub InviaSMSToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles InviaSMSToolStripMenuItem.Click
         If DataGridView1.Columns.Count = 20 Then
             eliminacolonna20()
         End If
         invio("SMS")
     End Sub
-    Private Sub StampaLetteraToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub StampaLetteraToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles StampaLetteraToolStripMenuItem.Click
         If DataGridView1.Columns.Count = 20 Then
             eliminacolonna20()
         End If
@@ -151,7 +168,7 @@ Partial Public Class Tabulato_Titoli
         Invia.Visible = True
     End Sub
 
-    Private Sub Annulla_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Annulla_Click(sender As System.Object, e As System.EventArgs) Handles Annulla.Click
         eliminacolonna20()
     End Sub
     Private Sub eliminacolonna20()
@@ -162,7 +179,7 @@ Partial Public Class Tabulato_Titoli
         Invia.Visible = False
     End Sub
 
-    Private Sub Invia_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Invia_Click(sender As System.Object, e As System.EventArgs) Handles Invia.Click
         messaggio()
     End Sub
 
@@ -170,7 +187,7 @@ Partial Public Class Tabulato_Titoli
     ''' Clicking swaps the hidden text box for a yellow combo box with the fixed choices. "---" in
     ''' the text box means no filter and becomes an empty entry.
     ''' </summary>
-    Private Sub Tipo_Titolo1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Tipo_Titolo1_Click(sender As System.Object, e As System.EventArgs) Handles Tipo_Titolo2.Click
         Panel4.Visible = True
         Tipo_Titolo2.Visible = False
         With Tipo_Titolo1
@@ -191,7 +208,7 @@ Partial Public Class Tabulato_Titoli
             .Focus()
         End With
     End Sub
-    Private Sub Compagnia1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Compagnia1_Click(sender As System.Object, e As System.EventArgs) Handles Compagnia2.Click
         Panel4.Visible = True
         Compagnia2.Visible = False
         With Compagnia1
@@ -211,7 +228,7 @@ Partial Public Class Tabulato_Titoli
             .Focus()
         End With
     End Sub
-    Private Sub Agenzia1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Agenzia1_Click(sender As System.Object, e As System.EventArgs) Handles Agenzia2.Click
         Panel4.Visible = True
         Agenzia2.Visible = False
         With Agenzia1
@@ -252,7 +269,7 @@ Partial Public Class Tabulato_Titoli
         End With
     End Sub
 
-    Private Sub Compagnia1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub Compagnia1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles Compagnia1.SelectedIndexChanged
         ' If the agency editor was never opened, only its text box changes, and aqua marks that it
         ' was set automatically. Otherwise the combo box is reset to the single matching code and
         ' that code is selected.
@@ -284,7 +301,7 @@ Partial Public Class Tabulato_Titoli
         End If
     End Sub
 
-    Private Sub Numero_Polizza1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Numero_Polizza1_Click(sender As System.Object, e As System.EventArgs) Handles Numero_Polizza1.Click
         Panel4.Visible = True
         Numero_Polizza1.BackColor = Color.Yellow
         ' The "---" placeholder is cleared so typing starts from an empty box. Any other text is
@@ -293,7 +310,7 @@ Partial Public Class Tabulato_Titoli
             Numero_Polizza1.Text = ""
         End If
     End Sub
-    Private Sub Contraente1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Contraente1_Click(sender As System.Object, e As System.EventArgs) Handles Contraente1.Click
         Panel4.Visible = True
         Contraente1.BackColor = Color.Yellow
         If Contraente1.Text = "---" Then

@@ -9,7 +9,7 @@ Partial Public Class Tabulato_Titoli
     ''' shown at the label's height. Yellow marks the field as edited for SalvaModifiche_Click.
     ''' "---" is the empty placeholder and is never copied into the editor.
     ''' </summary>
-    Private Sub ScadenzaRata2_Click(sender As Object, e As EventArgs)
+    Private Sub ScadenzaRata2_Click(sender As Object, e As EventArgs) Handles ScadenzaRata2.Click
         Panel4.Visible = True
         ScadenzaRata2.Visible = False
         ScadenzaRata1.Visible = True
@@ -25,7 +25,7 @@ Partial Public Class Tabulato_Titoli
         ScadenzaRata1.Focus()
     End Sub
 
-    Private Sub ScadenzaContratto2_Click(sender As Object, e As EventArgs)
+    Private Sub ScadenzaContratto2_Click(sender As Object, e As EventArgs) Handles ScadenzaContratto2.Click
         Panel4.Visible = True
         ScadenzaContratto2.Visible = False
         ScadenzaContratto1.Visible = True
@@ -43,13 +43,13 @@ Partial Public Class Tabulato_Titoli
     ''' Premio1 is edited in place with no overlay, so its Yellow BackColor is the only change
     ''' marker.
     ''' </summary>
-    Private Sub Premio1_Click(sender As Object, e As EventArgs)
+    Private Sub Premio1_Click(sender As Object, e As EventArgs) Handles Premio1.Click
         Panel4.Visible = True
         Premio1.BackColor = Color.Yellow
         If Premio1.Text = "---" Then Premio1.Text = ""
     End Sub
 
-    Private Sub Incassata2_Click(sender As Object, e As EventArgs)
+    Private Sub Incassata2_Click(sender As Object, e As EventArgs) Handles Incassata2.Click
         Panel4.Visible = True
         Incassata2.Visible = False
         Incassata1.Visible = True
@@ -63,7 +63,7 @@ Partial Public Class Tabulato_Titoli
         Incassata1.Focus()
     End Sub
 
-    Private Sub Stornata2_Click(sender As Object, e As EventArgs)
+    Private Sub Stornata2_Click(sender As Object, e As EventArgs) Handles Stornata2.Click
         Panel4.Visible = True
         Stornata2.Visible = False
         Stornata1.Visible = True
@@ -77,7 +77,7 @@ Partial Public Class Tabulato_Titoli
         Stornata1.Focus()
     End Sub
 
-    Private Sub RestituitainAgenzia2_Click(sender As Object, e As EventArgs)
+    Private Sub RestituitainAgenzia2_Click(sender As Object, e As EventArgs) Handles RestituitainAgenzia2.Click
         Panel4.Visible = True
         RestituitainAgenzia2.Visible = False
         RestituitainAgenzia1.Visible = True
@@ -91,7 +91,7 @@ Partial Public Class Tabulato_Titoli
         RestituitainAgenzia1.Focus()
     End Sub
 
-    Private Sub MotivoNonIncassabile2_Click(sender As Object, e As EventArgs)
+    Private Sub MotivoNonIncassabile2_Click(sender As Object, e As EventArgs) Handles MotivoNonIncassabile2.Click
         Panel4.Visible = True
         MotivoNonIncassabile2.Visible = False
         MotivoNonIncassabile1.Visible = True
@@ -114,7 +114,7 @@ Partial Public Class Tabulato_Titoli
     End Sub
 
 
-    Private Sub BeneAssicurato1_Click(sender As Object, e As EventArgs)
+    Private Sub BeneAssicurato1_Click(sender As Object, e As EventArgs) Handles BeneAssicurato2.Click
         Panel4.Visible = True
         BeneAssicurato2.Visible = False
         BeneAssicurato1.Visible = True
@@ -136,14 +136,14 @@ Partial Public Class Tabulato_Titoli
         BeneAssicurato1.Location = New Point(BeneAssicurato1.Location.X, BeneAssicurato.Location.Y)
         BeneAssicurato1.Focus()
     End Sub
-    Private Sub IdBeneAssicurato1_Click(sender As Object, e As EventArgs)
+    Private Sub IdBeneAssicurato1_Click(sender As Object, e As EventArgs) Handles IdBeneAssicurato1.Click
         Panel4.Visible = True
         IdBeneAssicurato1.BackColor = Color.Yellow
         If IdBeneAssicurato1.Text = "---" Then
             IdBeneAssicurato1.Text = ""
         End If
     End Sub
-    Private Sub Frazionamento2_Click(sender As Object, e As EventArgs)
+    Private Sub Frazionamento2_Click(sender As Object, e As EventArgs) Handles Frazionamento2.Click
         Panel4.Visible = True
         Frazionamento2.Visible = False
         Frazionamento1.Visible = True
@@ -164,7 +164,7 @@ Partial Public Class Tabulato_Titoli
         Frazionamento1.Focus()
     End Sub
 
-    Private Sub ScadenzaContrattuale2_Click(sender As Object, e As EventArgs)
+    Private Sub ScadenzaContrattuale2_Click(sender As Object, e As EventArgs) Handles ScadenzaContrattuale2.Click
         Panel4.Visible = True
         ScadenzaContrattuale2.Visible = False
         ScadenzaContrattuale1.Visible = True
@@ -178,7 +178,7 @@ Partial Public Class Tabulato_Titoli
         ScadenzaContrattuale1.Focus()
     End Sub
 
-    Private Sub Intermediario2_Click(sender As Object, e As EventArgs)
+    Private Sub Intermediario2_Click(sender As Object, e As EventArgs) Handles Intermediario2.Click
         Panel4.Visible = True
         Intermediario2.Visible = False
         Intermediario1.Visible = True
@@ -205,7 +205,7 @@ Partial Public Class Tabulato_Titoli
     ''' Note1 is edited in place. Scrollbars appear only while editing, and ripristina_panel1
     ''' removes them.
     ''' </summary>
-    Private Sub Note1_Click(sender As Object, e As EventArgs)
+    Private Sub Note1_Click(sender As Object, e As EventArgs) Handles Note1.Click
         Panel4.Visible = True
         Note1.BackColor = Color.Yellow
         Note1.ScrollBars = ScrollBars.Vertical
@@ -218,7 +218,7 @@ Partial Public Class Tabulato_Titoli
     ''' Cancels by restoring the display controls without copying anything to the grid, so pending
     ''' edits are lost.
     ''' </summary>
-    Private Sub Annulla1_Click(sender As Object, e As EventArgs)
+    Private Sub Annulla1_Click(sender As Object, e As EventArgs) Handles Annulla1.Click
         'SPOSTA I CONTROLLI NASCOSTI SOPRA A QUELLI VISIBILI E NASCONDI QUELLI MODIFICATI E VISIBILI
         ripristina_panel1()
     End Sub
@@ -301,7 +301,7 @@ Partial Public Class Tabulato_Titoli
     ''' in-place box that is Yellow, marks the field as changed. Agenzia2 counts as changed when it
     ''' is Aqua. This must run before ripristina_panel1, which clears those markers.
     ''' </summary>
-    Private Sub SalvaModifiche_Click(sender As Object, e As EventArgs)
+    Private Sub SalvaModifiche_Click(sender As Object, e As EventArgs) Handles SalvaModifiche.Click
         Dim cella As Integer
         cella = DataGridView1.CurrentRow.Index
         ' When the current row is the grid's last row, a blank row is added. The edit then goes to
@@ -361,7 +361,7 @@ Partial Public Class Tabulato_Titoli
         ripristina_panel1()
     End Sub
 
-    Private Sub Leggi_Click(sender As Object, e As EventArgs)
+    Private Sub Leggi_Click(sender As Object, e As EventArgs) Handles Leggi.Click
         RemoveHandler Lettura.SpeakCompleted, AddressOf SintesiVocale_SpeakCompleted
         ' The handler is removed and then added again, so repeated clicks never subscribe it
         ' twice. It also matters because the end-of-reading paths build a new SpeechSynthesizer,
@@ -442,7 +442,7 @@ Partial Public Class Tabulato_Titoli
     ''' Ends reading at any point. It disposes the synthesizer, starts a fresh one, and resets the
     ''' row counter so the next full reading starts from the top.
     ''' </summary>
-    Private Sub fineLettura_Click(sender As Object, e As EventArgs)
+    Private Sub fineLettura_Click(sender As Object, e As EventArgs) Handles fineLettura.Click
         Lettura.Dispose()
         fineLettura.Visible = False
         righe_in_lettura = 0

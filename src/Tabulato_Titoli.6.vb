@@ -531,7 +531,7 @@ Partial Public Class Tabulato_Titoli
     ''' Lets only digits, ".", "," and backspace reach the text box. Any other typed character is
     ''' swallowed by setting e.Handled.
     ''' </summary>
-    Private Sub Premio1_Keypress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Premio1_Keypress(sender As Object, e As KeyPressEventArgs) Handles Premio1.KeyPress
 
 
         Dim w As String()

@@ -8,7 +8,7 @@ Partial Public Class Tabulato_Titoli
 
 #Region "Controllo del Premio"
 
-    Private Sub Premio1_Textend(sender As Object, e As EventArgs)
+    Private Sub Premio1_Textend(sender As Object, e As EventArgs) Handles Premio1.TextChanged
 
         Dim premio As String
         Dim premio_euro As String
@@ -159,7 +159,7 @@ Partial Public Class Tabulato_Titoli
     ''' <summary>
     ''' Only digits, "/" and Backspace get through. Any other key is swallowed by setting Handled.
     ''' </summary>
-    Private Sub ScadenzaRata1_Keypress(sender As Object, e As KeyPressEventArgs)
+    Private Sub ScadenzaRata1_Keypress(sender As Object, e As KeyPressEventArgs) Handles ScadenzaRata1.KeyPress
 
         Dim values As String() = {"0", "1", "2", "3", "4", "5", "6", "7", "8", "9", "/"}
         Dim cont As Integer = 0
@@ -188,7 +188,7 @@ Partial Public Class Tabulato_Titoli
     End Sub
 
 
-    Private Sub DataGridView1_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
+    Private Sub DataGridView1_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles DataGridView1.EditingControlShowing
         With DataGridView1
             ' Columns 0, 1, 2, 3, 6, 10 and 18 do not hook txtNumeric here. The cast assumes the
             ' editing control is a text box.
@@ -265,7 +265,7 @@ Partial Public Class Tabulato_Titoli
     End Sub
 
 
-    Private Sub DataGridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DataGridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyDown
 
         ' Only Tab and the four arrow keys trigger the focus change. Other keys reach the grid
         ' unchanged.

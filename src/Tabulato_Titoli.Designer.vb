@@ -1165,7 +1165,7 @@ Partial Class Tabulato_Titoli
         '
         Me.ComboBox5.Font = New System.Drawing.Font("Calibri", 12.0!)
         Me.ComboBox5.FormattingEnabled = True
-        Me.ComboBox5.Items.AddRange(New Object() {"Tutti", "Agenzia", "Alfa Consulenze S.a.s.", "Beta Mediazioni"})
+        Me.ComboBox5.Items.AddRange(New Object() {"Tutti", "Agenzia", "Giuseppe Group S.R.L.", "Giuseppe Social Obvivo"})
         Me.ComboBox5.Location = New System.Drawing.Point(221, 51)
         Me.ComboBox5.Name = "ComboBox5"
         Me.ComboBox5.Size = New System.Drawing.Size(316, 27)

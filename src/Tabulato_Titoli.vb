@@ -178,4 +178,113 @@ Partial Public Class Tabulato_Titoli
         InitializeComponent()
     End Sub
 
+    ''' <summary>
+    ''' Opens on the demo's month, August 2020. Year and month are set while the grid has no
+    ''' columns, so their handlers load nothing yet; the 19 columns the code reads by index come
+    ''' next, then the rows, the totals and the first row, as the filter handlers load them.
+    ''' </summary>
+    Private Sub Tabulato_Titoli_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        ComboBox3.Text = "2020"
+        ComboBox4.Text = "Agosto"
+
+        With DataGridView1
+
+            ' Mono sizes the new columns against the new-row placeholder's missing cells, so the
+            ' automatic sizing waits until all the columns are there.
+            .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+            .Columns.Clear()
+
+            .Columns.Add("Compagnia", "Compagnia")
+            .Columns.Add("Agenzia", "Agenzia")
+            .Columns.Add("Intermediario", "Intermediario")
+            .Columns.Add("Tipo Titolo", "Tipo Titolo")
+            .Columns.Add("Contraente", "Contraente")
+            .Columns.Add("Numero Polizza", "Numero Polizza")
+            .Columns.Add("Bene Assicurato", "Bene Assicurato")
+            .Columns.Add("Identificativo", "Identificativo")
+            .Columns.Add(New DataGridViewCheckBoxColumn With {.Name = "Scadenza Contrattuale", .HeaderText = "Scadenza Contrattuale"})
+            .Columns.Add("Scadenza Rata", "Scadenza Rata")
+            .Columns.Add("Frazionamento", "Frazionamento")
+            .Columns.Add("Scadenza Prossima Rata", "Scadenza Prossima Rata")
+            .Columns.Add("Premio", "Premio")
+            .Columns.Add("Note", "Note")
+            .Columns.Add(New DataGridViewImageColumn With {.Name = "Documenti", .HeaderText = "Documenti"})
+            .Columns.Add("Incassata", "Incassata")
+            .Columns.Add("Restituita in Agenzia", "Restituita in Agenzia")
+            .Columns.Add("Stornata", "Stornata")
+            .Columns.Add("Motivo Non Incassabile", "Motivo Non Incassabile")
+            .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+
+            .ColumnHeadersDefaultCellStyle.Font = New Font("Calibri", 10, FontStyle.Bold)
+            .ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+            .ColumnHeadersDefaultCellStyle.BackColor = Color.Azure
+            .EnableHeadersVisualStyles = False
+            .RowsDefaultCellStyle.Font = New Font("Calibri", 10, FontStyle.Regular)
+
+        End With
+
+        ' Leggi_Click reads the selected voice, so the first one is selected.
+        For Each voce As InstalledVoice In Lettura.GetInstalledVoices()
+            SelezionaVoce.Items.Add(voce.VoiceInfo.Name)
+        Next
+        SelezionaVoce.SelectedIndex = 0
+
+        ComboBox4_SelectedIndexChanged(ComboBox4, EventArgs.Empty)
+
+    End Sub
+
+    ''' <summary>
+    ''' Any reading in progress ends with the list.
+    ''' </summary>
+    Private Sub Tabulato_Titoli_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed
+        fineLettura_Click(fineLettura, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the row memory_row_color in the Riepilogo Dati panel and highlights it. An empty cell
+    ''' shows "---", the placeholder every editor tests for. With an empty list the new-row
+    ''' placeholder is shown, all "---".
+    ''' </summary>
+    Private Sub cella_corrente()
+
+        With DataGridView1.Rows(Math.Min(memory_row_color, DataGridView1.Rows.Count - 1))
+
+            .DefaultCellStyle.BackColor = Color.Green
+            .DefaultCellStyle.ForeColor = Color.White
+
+            Compagnia2.Text = valore_cella(.Cells(0))
+            Agenzia2.Text = valore_cella(.Cells(1))
+            Intermediario2.Text = valore_cella(.Cells(2))
+            Tipo_Titolo2.Text = valore_cella(.Cells(3))
+            Contraente1.Text = valore_cella(.Cells(4))
+            Numero_Polizza1.Text = valore_cella(.Cells(5))
+            BeneAssicurato2.Text = valore_cella(.Cells(6))
+            IdBeneAssicurato1.Text = valore_cella(.Cells(7))
+            If valore_cella(.Cells(8)) = "True" Then
+                ScadenzaContratto2.Text = "Si"
+            ElseIf valore_cella(.Cells(8)) = "False" Then
+                ScadenzaContratto2.Text = "No"
+            Else
+                ScadenzaContratto2.Text = "---"
+            End If
+            ScadenzaRata2.Text = valore_cella(.Cells(9))
+            Frazionamento2.Text = valore_cella(.Cells(10))
+            ScadenzaContrattuale2.Text = valore_cella(.Cells(11))
+            Premio1.Text = valore_cella(.Cells(12))
+            Note1.Text = valore_cella(.Cells(13))
+            Incassata2.Text = valore_cella(.Cells(15))
+            RestituitainAgenzia2.Text = valore_cella(.Cells(16))
+            Stornata2.Text = valore_cella(.Cells(17))
+            MotivoNonIncassabile2.Text = valore_cella(.Cells(18))
+
+        End With
+
+    End Sub
+
+    Private Function valore_cella(cella As DataGridViewCell) As String
+        If cella.Value Is Nothing OrElse cella.Value.ToString = "" Then Return "---"
+        Return cella.Value.ToString
+    End Function
+
 End Class
