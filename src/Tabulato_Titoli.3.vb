@@ -158,6 +158,8 @@ Partial Public Class Tabulato_Titoli
             Column.HeaderText = "Invio Messaggi " + cosa + " a"
             ' The channel is part of the name, so the header shows which sending mode is active.
             Column.Name = "Invio Messaggi " + cosa + " a"
+            ' Mono would size it against rows that have no cell for it yet, so it keeps its width.
+            Column.AutoSizeMode = DataGridViewAutoSizeColumnMode.None
             .Columns.Add(Column)
             ' The grid is expected to hold 19 columns, so the added one gets index 19.
             ' DisplayIndex 0 only moves it on screen to the first position, and its index stays 19
