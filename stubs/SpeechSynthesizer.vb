@@ -17,6 +17,11 @@ Namespace System.Speech.Synthesis
         Private inPausa As Boolean
         Private chiuso As Boolean
 
+        ' The lines written are read in UTF-8, whatever encoding the program's console started with.
+        Shared Sub New()
+            Console.OutputEncoding = New Text.UTF8Encoding(False)
+        End Sub
+
         Public Sub SpeakAsync(testo As String)
             SyncLock coda
                 coda.Enqueue(testo)
