@@ -8,6 +8,8 @@ Public Class PDF
     Private compagnia As String = Tabulato_Titoli.DataGridView1.CurrentRow.Cells(0).Value
     Private tipo_polizza As String = Tabulato_Titoli.DataGridView1.CurrentRow.Cells(6).Value
     Private Sub PDF_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Label1.Text = "N. Polizza: " & numero_di_polizza
+        Label2.Text = "Compagnia: " & compagnia
         ' Building policies always show RDI_Fabbricato.pdf, whatever the company.
         If Not tipo_polizza = "Fabbricato(i)" Then
             ' A company other than these three leaves PolizzaPDF empty and Label16 hidden, so no

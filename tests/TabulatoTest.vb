@@ -265,6 +265,8 @@ Public Class TabulatoTest
 
             Dim finestre = Application.OpenForms.OfType(Of Obvivo.PDF).ToList()
             Assert.Equal(2, finestre.Count)
+            Assert.Equal("N. Polizza: 19759C", finestre(1).Label1.Text)
+            Assert.Equal("Compagnia: RDI", finestre(1).Label2.Text)
             Assert.Equal(cartella & "\pdf\RDI_assicurazioni.pdf", finestre(0).PolizzaPDF.src)
             Assert.False(finestre(0).Label16.Visible)
             Assert.True(finestre(1).Label16.Visible)
