@@ -250,8 +250,13 @@ Partial Public Class Tabulato_Titoli
 
         With DataGridView1.Rows(Math.Min(memory_row_color, DataGridView1.Rows.Count - 1))
 
-            .DefaultCellStyle.BackColor = Color.Green
-            .DefaultCellStyle.ForeColor = Color.White
+            ' The row shown is the one Salva and the documents window use, so it becomes the
+            ' grid's current row. The new-row placeholder is shown but neither coloured nor current.
+            If Not .IsNewRow Then
+                .DefaultCellStyle.BackColor = Color.Green
+                .DefaultCellStyle.ForeColor = Color.White
+                If DataGridView1.CurrentRow Is Nothing OrElse DataGridView1.CurrentRow.Index <> .Index Then DataGridView1.CurrentCell = .Cells(0)
+            End If
 
             Compagnia2.Text = valore_cella(.Cells(0))
             Agenzia2.Text = valore_cella(.Cells(1))

@@ -35,6 +35,10 @@ Public Class TabulatoTest
         Assert.False(t.GroupBox3.Enabled)
         Assert.Equal("---", t.Contraente1.Text)
         Assert.Equal("Totale Numero Titoli: 0", t.NumeroTitoli.Text)
+        Assert.NotEqual(Color.Green, g.Rows(0).DefaultCellStyle.BackColor)
+
+        t.ComboBox4.SelectedItem = "Agosto"
+        Assert.Single(g.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.DefaultCellStyle.BackColor = Color.Green))
     End Sub
 
     <Fact>
@@ -78,8 +82,14 @@ Public Class TabulatoTest
     Public Sub Salva_riporta_i_campi_nella_riga_e_Annulla_li_scarta()
         Dim t = Tabulato()
         Dim g = t.DataGridView1
-        Clic(g, 3, 1)
+        Dim contraenti = g.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(4).Value).ToList()
+        Evento(t.Contraente1, "Click", EventArgs.Empty)
+        t.Contraente1.Text = "Bianconi Lucia"
+        t.SalvaModifiche.PerformClick()
+        contraenti(0) = "Bianconi Lucia"
+        Assert.Equal(contraenti, g.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(4).Value).ToList())
 
+        Clic(g, 3, 1)
         Evento(t.Contraente1, "Click", EventArgs.Empty)
         Assert.True(t.Panel4.Visible)
         t.Contraente1.Text = "Condominio Nuovo"
