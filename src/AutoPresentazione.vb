@@ -68,7 +68,8 @@ Public Class AutoPresentazione
             MiPresento.Resume()
             Button1.Text = "Pausa"
         ElseIf Button1.Text = "Leggi" Then
-            ' "Leggi" speaks the whole text in one call, not in chunks.
+            ' "Leggi" speaks the whole text in one call, not in chunks, so that call is the last one.
+            completato = 1
             MiPresento.SpeakAsync(TextBox1.Text)
             Button1.Text = "Pausa"
             Button2.Visible = True

@@ -49,5 +49,8 @@ Public Class AutoPresentazioneTest
         finestra.Button2.PerformClick()
         Assert.Equal("Leggi", finestra.Button1.Text)
         Assert.False(finestra.Button2.Visible)
+
+        letto = Parlato(Sub() finestra.Button1.PerformClick(), Function() finestra.Button1.Text = "Leggi")
+        Assert.Equal(testo.Replace(vbCr, " ").Replace(vbLf, " "), Assert.Single(Righe(letto)))
     End Sub
 End Class
