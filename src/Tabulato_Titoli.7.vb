@@ -270,7 +270,7 @@ Partial Public Class Tabulato_Titoli
         ' Only Tab and the four arrow keys trigger the focus change. Other keys reach the grid
         ' unchanged.
         If e.KeyCode = Keys.Tab Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Or e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Then
-            DataGridView1.GetNextControl(DataGridView1, True).Focus()
+            Me.SelectNextControl(DataGridView1, True, True, True, True)
         End If
 
     End Sub

@@ -152,6 +152,11 @@ Public Class TabulatoTest
         g.BeginEdit(True)
         Assert.True(passa(g.EditingControl, "a"c))
         g.EndEdit()
+
+        t.Activate()
+        g.Focus()
+        Evento(g, "KeyDown", New KeyEventArgs(Keys.Tab))
+        Assert.Same(t.Button1, t.ActiveControl)
     End Sub
 
     <Fact>
