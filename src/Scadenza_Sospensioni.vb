@@ -25,6 +25,8 @@ Public Class Scadenza_Sospensioni
                     .Rows(Me.memory_row_color).DefaultCellStyle.ForeColor = Color.Black
                     .Rows(Me.memory_row_color).DefaultCellStyle.Font = New Font("Calibri", 10, FontStyle.Regular)
                     .Rows(Me.memory_row_color).Cells(Me.memory_cell_color).Style.Font = New Font("Calibri", 10, FontStyle.Regular)
+                    .Rows(Me.memory_row_color).Cells(Me.memory_cell_color).Style.SelectionBackColor = Color.Empty
+                    .Rows(Me.memory_row_color).Cells(Me.memory_cell_color).Style.SelectionForeColor = Color.Empty
 
                 End If
 
@@ -144,6 +146,14 @@ Public Class Scadenza_Sospensioni
 
         End With
 
+    End Sub
+    ''' <summary>
+    ''' Sorting moves the rows, so the stored index follows the highlighted row to its new place.
+    ''' </summary>
+    Private Sub DataGridView1_Sorted(sender As Object, e As EventArgs) Handles DataGridView1.Sorted
+        For Each riga As DataGridViewRow In Me.DataGridView1.Rows
+            If riga.DefaultCellStyle.BackColor = Color.Green Then Me.memory_row_color = riga.Index
+        Next
     End Sub
     Private Sub Scadenza_Sospensioni_Closed(sender As Object, e As EventArgs) Handles Me.Closed
 

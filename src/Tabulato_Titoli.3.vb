@@ -10,6 +10,7 @@ Partial Public Class Tabulato_Titoli
 
         Dim ris1 As String
         Dim ris2 As String
+        Dim segno As String = ""
         ' A comma is looked for before a dot. Only the text before the first separator and the
         ' text up to the next one are kept.
         If valore.ToString.IndexOf(",") > -1 Then
@@ -23,6 +24,11 @@ Partial Public Class Tabulato_Titoli
         Else
             ris1 = valore.ToString
             ris2 = "00"
+        End If
+        ' A minus sign is set aside, so that only the digits are grouped.
+        If ris1.StartsWith("-") Then
+            segno = "-"
+            ris1 = ris1.Substring(1)
         End If
 
         ' Dots are counted from the right: length mod 3 gives the digits before the first dot (7
@@ -75,7 +81,7 @@ Partial Public Class Tabulato_Titoli
             ris2 = ris2 & "0"
         End If
 
-        Return ris1 & "," & ris2
+        Return segno & ris1 & "," & ris2
     End Function
 
     ''' <summary>

@@ -386,7 +386,7 @@ Partial Public Class Tabulato_Titoli
 
         ElseIf anno.ToString = "2003" Then
 
-            risultato = "duemila tre"
+            risultato = "duemila e tre"
 
         ElseIf anno.ToString = "2004" Then
 

@@ -22,8 +22,8 @@ Partial Public Class Tabulato_Titoli
 
             If Premio1.Text.IndexOf("€") > -1 Then
 
-                ' Only the text between the first and any second "€" is kept.
-                premio = Trim(Premio1.Text.Split("€")(1))
+                ' The "€" is dropped wherever it stands, before or after the number.
+                premio = Trim(Premio1.Text.Replace("€", ""))
 
             Else
 
