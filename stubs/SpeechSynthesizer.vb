@@ -119,7 +119,8 @@ Namespace System.Speech.Synthesis
                 chiuso = True
                 coda.Clear()
                 segnale("CONT")
-                If processo IsNot Nothing AndAlso Not processo.HasExited Then processo.Kill()
+                ' The kill command, unlike Process.Kill, does not throw when espeak-ng has just ended.
+                segnale("KILL")
                 Monitor.PulseAll(coda)
             End SyncLock
         End Sub
