@@ -120,7 +120,7 @@ Public Class Menu1
         If CheckBox1.Checked = False Then
             Me.Location = New Point(x - Me.Width, 5)
         Else
-            cecco()
+            centra()
         End If
     End Sub
 
@@ -129,7 +129,7 @@ Public Class Menu1
     ''' into the Integer coordinate: with x = 1920 and a width of 937, 960 - 468.5 = 491.5, which
     ''' rounds to 492.
     ''' </summary>
-    Private Sub cecco()
+    Private Sub centra()
         If CheckBox1.Checked = True Then
             Me.Location = New Point(x / 2 - (Me.Width) / 2, 5)
         End If
@@ -140,7 +140,7 @@ Public Class Menu1
     ''' next Button1 click docks it to the right again.
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
-        cecco()
+        centra()
     End Sub
 
     Private Sub InformazioniToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InformazioniToolStripMenuItem.Click
@@ -156,7 +156,7 @@ Public Class Menu1
         MsgBox("Funzionalità ancora non attiva", MsgBoxStyle.Exclamation, "Obvivo (Demo)")
     End Sub
 
-    Private Sub TabulatoDelleQuietanzeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabulatoDeiTitoliToolStripMenuItem.Click
+    Private Sub TabulatoDeiTitoliToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabulatoDeiTitoliToolStripMenuItem.Click
         ' Show is modeless, so the menu bar stays usable while the list is open.
         Tabulato_Titoli.Show()
     End Sub

@@ -8,7 +8,7 @@ Partial Public Class Tabulato_Titoli
 
 #Region "Controllo del Premio"
 
-    Private Sub Premio1_Textend(sender As Object, e As EventArgs) Handles Premio1.TextChanged
+    Private Sub Premio1_TextChanged(sender As Object, e As EventArgs) Handles Premio1.TextChanged
 
         Dim premio As String
         Dim premio_euro As String
@@ -199,7 +199,7 @@ Partial Public Class Tabulato_Titoli
     End Sub
 
 
-    Private Sub txtNumeric_KeyDown(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtNumeric.KeyPress
+    Private Sub txtNumeric_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtNumeric.KeyPress
         Dim flag As Integer = 0
 
         With DataGridView1

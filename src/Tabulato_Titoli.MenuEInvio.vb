@@ -195,7 +195,7 @@ Partial Public Class Tabulato_Titoli
     ''' Clicking swaps the hidden text box for a yellow combo box with the fixed choices. "---" in
     ''' the text box means no filter and becomes an empty entry.
     ''' </summary>
-    Private Sub Tipo_Titolo1_Click(sender As System.Object, e As System.EventArgs) Handles Tipo_Titolo2.Click
+    Private Sub Tipo_Titolo2_Click(sender As System.Object, e As System.EventArgs) Handles Tipo_Titolo2.Click
         Panel4.Visible = True
         Tipo_Titolo2.Visible = False
         With Tipo_Titolo1
@@ -216,7 +216,7 @@ Partial Public Class Tabulato_Titoli
             .Focus()
         End With
     End Sub
-    Private Sub Compagnia1_Click(sender As System.Object, e As System.EventArgs) Handles Compagnia2.Click
+    Private Sub Compagnia2_Click(sender As System.Object, e As System.EventArgs) Handles Compagnia2.Click
         Panel4.Visible = True
         Compagnia2.Visible = False
         With Compagnia1
@@ -236,7 +236,7 @@ Partial Public Class Tabulato_Titoli
             .Focus()
         End With
     End Sub
-    Private Sub Agenzia1_Click(sender As System.Object, e As System.EventArgs) Handles Agenzia2.Click
+    Private Sub Agenzia2_Click(sender As System.Object, e As System.EventArgs) Handles Agenzia2.Click
         Panel4.Visible = True
         Agenzia2.Visible = False
         With Agenzia1

@@ -114,7 +114,7 @@ Partial Public Class Tabulato_Titoli
     End Sub
 
 
-    Private Sub BeneAssicurato1_Click(sender As Object, e As EventArgs) Handles BeneAssicurato2.Click
+    Private Sub BeneAssicurato2_Click(sender As Object, e As EventArgs) Handles BeneAssicurato2.Click
         Panel4.Visible = True
         BeneAssicurato2.Visible = False
         BeneAssicurato1.Visible = True
