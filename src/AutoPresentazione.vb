@@ -140,27 +140,27 @@ Public Class AutoPresentazione
     End Sub
 
     Private Function testo(valore As Object)
-        Dim time As Integer = DateTime.Now.Hour.ToString
-        Dim Buona As String
+        Dim ora As Integer = DateTime.Now.Hour.ToString
+        Dim saluto As String
 
         ' The four ranges cover hours 0 to 23, so the greeting is always set.
-        If time >= 0 And time <= 5 Then
-            Buona = "Buona Nottata"
+        If ora >= 0 And ora <= 5 Then
+            saluto = "Buona Nottata"
         End If
 
-        If time >= 6 And time <= 13 Then
-            Buona = "Buongiorno"
+        If ora >= 6 And ora <= 13 Then
+            saluto = "Buongiorno"
         End If
 
-        If time >= 14 And time <= 17 Then
-            Buona = "Buon Pomeriggio"
+        If ora >= 14 And ora <= 17 Then
+            saluto = "Buon Pomeriggio"
         End If
 
-        If time >= 18 And time <= 23 Then
-            Buona = "Buonasera"
+        If ora >= 18 And ora <= 23 Then
+            saluto = "Buonasera"
         End If
         If valore = 0 Then
-            testo = Buona + " a tutti!" + vbCrLf +
+            testo = saluto + " a tutti!" + vbCrLf +
 "Io sono Obvivo, e la voce che sentite non è registrata, ma sfrutta il sintetizzatore vocale presente in questo computer, ma vi prometto che presto avrò una mia voce personale." + vbCrLf +
 "La musica di sottofondo che sentite è quella che Steve Jobs utilizzò durante la presentazione del primo MAC, il computer che rivoluzionò il mondo dell'informatica." + vbCrLf +
 "Ma non è per emularlo che l'ho messa, bensì per ricordare che un uomo come Steve Jobs, e come tanti altri prima di lui, hanno dimostrato, con il proprio modo di vivere, che non esiste una fine, ma solo un inizio." + vbCrLf +
@@ -181,7 +181,7 @@ vbCrLf +
 "Io sono: Obvivo!"
 
         ElseIf valore = 1 Then
-            testo = Buona + " a tutti!" + vbCrLf +
+            testo = saluto + " a tutti!" + vbCrLf +
 "Io sono Obvivo, e, se lo vorrai, sarò il tuo strumento più utile in questa avventura"
         End If
 

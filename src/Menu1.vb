@@ -8,7 +8,7 @@ Public Class Menu1
     ''' The working-area width of the primary screen is read once, at construction. Every later
     ''' docking or centring uses this value, even if the form is moved or the resolution changes.
     ''' </summary>
-    Dim x As Integer = Screen.PrimaryScreen.WorkingArea.Width
+    Dim larghezza_schermo As Integer = Screen.PrimaryScreen.WorkingArea.Width
     ''' <summary>
     ''' The login is read once, when this form is created, so the login text box must already hold
     ''' the user name by then; later edits to that box are not seen here.
@@ -22,7 +22,7 @@ Public Class Menu1
         Accesso.Visible = False
         ' Docks the bar at the top right, 5 pixels down. For example, a 1920-pixel working area
         ' and a 937-pixel form give X = 983.
-        Me.Location = New Point(x - y, 5)
+        Me.Location = New Point(larghezza_schermo - y, 5)
 
         'Impostazioni utente: gestione dell'interfaccia applicativa per Profilo 1 (Dipendente1)
         If (login = "Dipendente1") Then 'Solo ed esclusivamente per il Dipendente 1 rimuovere quanto qui presente.
@@ -118,7 +118,7 @@ Public Class Menu1
         ' The width has just changed, so the position is worked out again from the new width.
         ' Otherwise a right-docked bar would leave a gap or run off the screen edge.
         If CheckBox1.Checked = False Then
-            Me.Location = New Point(x - Me.Width, 5)
+            Me.Location = New Point(larghezza_schermo - Me.Width, 5)
         Else
             centra()
         End If
@@ -126,12 +126,12 @@ Public Class Menu1
 
     ''' <summary>
     ''' Centres the bar horizontally, 5 pixels from the top. The "/" gives a Double that is rounded
-    ''' into the Integer coordinate: with x = 1920 and a width of 937, 960 - 468.5 = 491.5, which
-    ''' rounds to 492.
+    ''' into the Integer coordinate: with larghezza_schermo = 1920 and a width of 937,
+    ''' 960 - 468.5 = 491.5, which rounds to 492.
     ''' </summary>
     Private Sub centra()
         If CheckBox1.Checked = True Then
-            Me.Location = New Point(x / 2 - (Me.Width) / 2, 5)
+            Me.Location = New Point(larghezza_schermo / 2 - (Me.Width) / 2, 5)
         End If
     End Sub
 

@@ -534,39 +534,39 @@ Partial Public Class Tabulato_Titoli
     Private Sub Premio1_Keypress(sender As Object, e As KeyPressEventArgs) Handles Premio1.KeyPress
 
 
-        Dim w As String()
-        Dim r As Integer = 0
-        Dim g As Integer
+        Dim valori As String()
+        Dim cont As Integer = 0
+        Dim flag As Integer
         ' Both "." and "," are listed, so a decimal value can be typed with either separator.
-        w = New String() {"0", "1", "2", "3", "4", "5", "6", "7", "8", "9", ".", ","}
-        r = 0
-        g = 0
-        ' g ends as 1 when the key matched no entry and 0 when it matched one. Exit While stops at
-        ' the first match, so a later mismatch cannot set g back to 1.
-        While (r <= w.Length - 1)
+        valori = New String() {"0", "1", "2", "3", "4", "5", "6", "7", "8", "9", ".", ","}
+        cont = 0
+        flag = 0
+        ' flag ends as 1 when the key matched no entry and 0 when it matched one. Exit While stops
+        ' at the first match, so a later mismatch cannot set flag back to 1.
+        While (cont <= valori.Length - 1)
 
-            If e.KeyChar.ToString <> w(r) Then
+            If e.KeyChar.ToString <> valori(cont) Then
 
-                g = 1
+                flag = 1
 
             Else
 
-                g = 0
+                flag = 0
                 Exit While
 
             End If
 
-            r = r + 1
+            cont = cont + 1
         End While
         ' Backspace, character code 8, is not in the list, so it is allowed separately here.
         ' Without this check the user could not delete characters while typing.
         If (Asc(e.KeyChar) = 8) Then
 
-            g = 0
+            flag = 0
 
         End If
         ' Setting Handled to True keeps the character from being inserted into the control.
-        If (g = 1) Then
+        If (flag = 1) Then
 
             e.Handled = True
 

@@ -119,8 +119,8 @@ Partial Public Class Tabulato_Titoli
     ''' </summary>
     Private Sub dati_di_prova()
 
-        Dim importo_pdf As Image = My.Resources.pdf
-        Dim importo_nopdf As Image = My.Resources.nopdf
+        Dim icona_pdf As Image = My.Resources.pdf
+        Dim icona_nopdf As Image = My.Resources.nopdf
 
 
         ' A "Subagente" login is locked to a single sub-agent before any filtering, so it can only
@@ -155,17 +155,17 @@ Partial Public Class Tabulato_Titoli
                             ' The value order must match the grid columns. Index 12 holds the
                             ' amount text that calcolo_importi_datagridview parses, and index 14
                             ' holds the image.
-                            .Rows.Add("RDI", "399", "Agenzia", "Quietanza", "Rossetti Paolo", "01000PN", "Autovettura", "TG289GC", True, "01/08/2020", "Annuale", "01/08/2021", "€ 1.250,00", "", importo_pdf)
+                            .Rows.Add("RDI", "399", "Agenzia", "Quietanza", "Rossetti Paolo", "01000PN", "Autovettura", "TG289GC", True, "01/08/2020", "Annuale", "01/08/2021", "€ 1.250,00", "", icona_pdf)
                         End If
 
                         If ComboBox5.Text = "Tutti" Or ComboBox5.Text = "Giuseppe Group S.R.L." Then
-                            .Rows.Add("RDI", "399", "Giuseppe Group S.R.L.", "Polizza Nuova", "Verdini Carlo", "02.19.2134N", "Casa", "", True, "12/08/2020", "Annuale", "12/08/2021", "€ 357,50", "", importo_pdf)
+                            .Rows.Add("RDI", "399", "Giuseppe Group S.R.L.", "Polizza Nuova", "Verdini Carlo", "02.19.2134N", "Casa", "", True, "12/08/2020", "Annuale", "12/08/2021", "€ 357,50", "", icona_pdf)
                         End If
 
                         If ComboBox5.Text = "Tutti" Or ComboBox5.Text = "Giuseppe Social Obvivo" Then
-                            .Rows.Add("RDI", "399", "Giuseppe Social Obvivo", "Polizza Sostituente", "Lazzo Andrea", "H101PPU10", "Infortuni", "", False, "14/08/2020", "Annuale", "14/08/2021", "€ 853,30", "", importo_pdf)
-                            .Rows.Add("RDI", "399", "Giuseppe Social Obvivo", "Quietanza", "Bianconi Luca", "1254K", "Ufficio", "", False, "15/08/2020", "Semestrale", "15/02/2021", "€ 297,70", "", importo_pdf)
-                            .Rows.Add("RDI", "399", "Giuseppe Social Obvivo", "Polizza Nuova", "Condominio Lascito", "19759C", "Fabbricato(i)", "Via Felicis, 8", True, "18/08/2020", "Annuale", "18/08/2021", "€ 900,50", "", importo_pdf)
+                            .Rows.Add("RDI", "399", "Giuseppe Social Obvivo", "Polizza Sostituente", "Lazzo Andrea", "H101PPU10", "Infortuni", "", False, "14/08/2020", "Annuale", "14/08/2021", "€ 853,30", "", icona_pdf)
+                            .Rows.Add("RDI", "399", "Giuseppe Social Obvivo", "Quietanza", "Bianconi Luca", "1254K", "Ufficio", "", False, "15/08/2020", "Semestrale", "15/02/2021", "€ 297,70", "", icona_pdf)
+                            .Rows.Add("RDI", "399", "Giuseppe Social Obvivo", "Polizza Nuova", "Condominio Lascito", "19759C", "Fabbricato(i)", "Via Felicis, 8", True, "18/08/2020", "Annuale", "18/08/2021", "€ 900,50", "", icona_pdf)
                         End If
 
                     End If
@@ -173,13 +173,13 @@ Partial Public Class Tabulato_Titoli
                     If (ComboBox1.Text = "Tutte" Or ComboBox1.Text = "ARIX") And (ComboBox2.Text = "Tutte" Or ComboBox2.Text = "751") Then
 
                         If ComboBox5.Text = "Tutti" Or ComboBox5.Text = "Agenzia" Then
-                            .Rows.Add("ARIX", "751", "Agenzia", "Polizza Sostituente", "Zuzzurellone Marco", "385008Q", "Motociclo", "TG289GC", True, "30/08/2020", "Semestrale", "30/02/2021", "€ 285,55", "", importo_nopdf)
-                            .Rows.Add("ARIX", "751", "Agenzia", "Quietanza", "Sognatrice Mariella", "145876325B", "Autovettura", "TS555955", True, "13/08/2020", "Annuale", "13/08/2021", "€ 318,00", "", importo_pdf)
-                            .Rows.Add("ARIX", "751", "Agenzia", "Appendice", "Stupenda Costanza", "85.1485220Y", "Autovettura", "FG98541", False, "24/08/2020", "Semestrale", "24/02/2021", "€ 925,00", "", importo_pdf)
+                            .Rows.Add("ARIX", "751", "Agenzia", "Polizza Sostituente", "Zuzzurellone Marco", "385008Q", "Motociclo", "TG289GC", True, "30/08/2020", "Semestrale", "30/02/2021", "€ 285,55", "", icona_nopdf)
+                            .Rows.Add("ARIX", "751", "Agenzia", "Quietanza", "Sognatrice Mariella", "145876325B", "Autovettura", "TS555955", True, "13/08/2020", "Annuale", "13/08/2021", "€ 318,00", "", icona_pdf)
+                            .Rows.Add("ARIX", "751", "Agenzia", "Appendice", "Stupenda Costanza", "85.1485220Y", "Autovettura", "FG98541", False, "24/08/2020", "Semestrale", "24/02/2021", "€ 925,00", "", icona_pdf)
                         End If
 
                         If ComboBox5.Text = "Tutti" Or ComboBox5.Text = "Giuseppe Group S.R.L." Then
-                            .Rows.Add("ARIX", "751", "Giuseppe Group S.R.L.", "Polizza Nuova", "Neroni Stefano", "MN104.590", "Autocarro", "FB785OO", True, "15/08/2020", "Annuale", "15/08/2021", "€ 510,50", "", importo_nopdf)
+                            .Rows.Add("ARIX", "751", "Giuseppe Group S.R.L.", "Polizza Nuova", "Neroni Stefano", "MN104.590", "Autocarro", "FB785OO", True, "15/08/2020", "Annuale", "15/08/2021", "€ 510,50", "", icona_nopdf)
                         End If
 
                     End If
@@ -187,13 +187,13 @@ Partial Public Class Tabulato_Titoli
                     If (ComboBox1.Text = "Tutte" Or ComboBox1.Text = "Nuova") And (ComboBox2.Text = "Tutte" Or ComboBox2.Text = "983") Then
 
                         If ComboBox5.Text = "Tutti" Or ComboBox5.Text = "Giuseppe Group S.R.L." Then
-                            .Rows.Add("Nuova", "983", "Giuseppe Group S.R.L.", "Polizza Nuova", "Traguardo Domenico", "T0154985", "Infortuni", "", True, "28/08/2020", "Annuale", "28/08/2021", "€ 515,00", "", importo_nopdf)
+                            .Rows.Add("Nuova", "983", "Giuseppe Group S.R.L.", "Polizza Nuova", "Traguardo Domenico", "T0154985", "Infortuni", "", True, "28/08/2020", "Annuale", "28/08/2021", "€ 515,00", "", icona_nopdf)
                         End If
 
                         If ComboBox5.Text = "Tutti" Or ComboBox5.Text = "Giuseppe Social Obvivo" Then
-                            .Rows.Add("Nuova", "983", "Giuseppe Social Obvivo", "Quietanza", "Canterino Michele", "10.251.013", "Motorino", "TA39900", False, "21/08/2020", "Semestrale", "21/02/2021", "€ 315,00", "", importo_nopdf)
-                            .Rows.Add("Nuova", "983", "Giuseppe Social Obvivo", "Polizza Nuova", "Condominio Moschito", "184527M", "Fabbricato(i)", "Via Canalis", True, "18/08/2020", "Annuale", "18/08/2021", "€ 700,10", "", importo_nopdf)
-                            .Rows.Add("Nuova", "983", "Giuseppe Social Obvivo", "Quietanza", "Cambiante Susanna", "968745U", "Autovettura", "XM779O", True, "31/08/2020", "Semestrale", "31/02/2021", "€ 1.593,50", "", importo_nopdf)
+                            .Rows.Add("Nuova", "983", "Giuseppe Social Obvivo", "Quietanza", "Canterino Michele", "10.251.013", "Motorino", "TA39900", False, "21/08/2020", "Semestrale", "21/02/2021", "€ 315,00", "", icona_nopdf)
+                            .Rows.Add("Nuova", "983", "Giuseppe Social Obvivo", "Polizza Nuova", "Condominio Moschito", "184527M", "Fabbricato(i)", "Via Canalis", True, "18/08/2020", "Annuale", "18/08/2021", "€ 700,10", "", icona_nopdf)
+                            .Rows.Add("Nuova", "983", "Giuseppe Social Obvivo", "Quietanza", "Cambiante Susanna", "968745U", "Autovettura", "XM779O", True, "31/08/2020", "Semestrale", "31/02/2021", "€ 1.593,50", "", icona_nopdf)
                         End If
 
                     End If
@@ -203,17 +203,17 @@ Partial Public Class Tabulato_Titoli
                 If ComboBox4.Text = "Tutti" Or ComboBox4.Text = "Settembre" Then
 
                     If (ComboBox1.Text = "Tutte" Or ComboBox1.Text = "RDI") And (ComboBox2.Text = "Tutte" Or ComboBox2.Text = "399") And (ComboBox5.Text = "Tutti" Or ComboBox5.Text = "Giuseppe Social Obvivo") Then
-                        .Rows.Add("RDI", "399", "Giuseppe Social Obvivo", "Polizza Sostituente", "Lazzo Andrea", "H101PPU10", "Infortuni", "", False, "14/09/2020", "Annuale", "14/09/2021", "€ 853,30", "", importo_nopdf)
-                        .Rows.Add("RDI", "399", "Giuseppe Social Obvivo", "Polizza Nuova", "Verdini Carlo", "02.19.2134N", "Casa", "", True, "12/09/2020", "Annuale", "12/09/2021", "€ 357,50", "", importo_nopdf)
-                        .Rows.Add("RDI", "399", "Giuseppe Social Obvivo", "Quietanza", "Bianconi Luca", "1254K", "Ufficio", "", False, "15/09/2020", "Semestrale", "15/03/2021", "€ 297,70", "", importo_nopdf)
+                        .Rows.Add("RDI", "399", "Giuseppe Social Obvivo", "Polizza Sostituente", "Lazzo Andrea", "H101PPU10", "Infortuni", "", False, "14/09/2020", "Annuale", "14/09/2021", "€ 853,30", "", icona_nopdf)
+                        .Rows.Add("RDI", "399", "Giuseppe Social Obvivo", "Polizza Nuova", "Verdini Carlo", "02.19.2134N", "Casa", "", True, "12/09/2020", "Annuale", "12/09/2021", "€ 357,50", "", icona_nopdf)
+                        .Rows.Add("RDI", "399", "Giuseppe Social Obvivo", "Quietanza", "Bianconi Luca", "1254K", "Ufficio", "", False, "15/09/2020", "Semestrale", "15/03/2021", "€ 297,70", "", icona_nopdf)
                     End If
 
                     If (ComboBox1.Text = "Tutte" Or ComboBox1.Text = "ARIX") And (ComboBox2.Text = "Tutte" Or ComboBox2.Text = "751") And (ComboBox5.Text = "Tutti" Or ComboBox5.Text = "Agenzia") Then
-                        .Rows.Add("ARIX", "751", "Agenzia", "Quietanza", "Sognatrice Mariella", "145876325B", "Autovettura", "TS555955", True, "13/09/2020", "Annuale", "13/09/2021", "€ 318,00", "", importo_nopdf)
+                        .Rows.Add("ARIX", "751", "Agenzia", "Quietanza", "Sognatrice Mariella", "145876325B", "Autovettura", "TS555955", True, "13/09/2020", "Annuale", "13/09/2021", "€ 318,00", "", icona_nopdf)
                     End If
 
                     If (ComboBox1.Text = "Tutte" Or ComboBox1.Text = "Nuova") And (ComboBox2.Text = "Tutte" Or ComboBox2.Text = "983") And (ComboBox5.Text = "Tutti" Or ComboBox5.Text = "Giuseppe Social Obvivo") Then
-                        .Rows.Add("Nuova", "983", "Giuseppe Social Obvivo", "Polizza Nuova", "Condominio Moschito", "184527M", "Fabbricato(i)", "Via Canalis", True, "18/09/2020", "Annuale", "18/09/2021", "€ 700,10", "", importo_nopdf)
+                        .Rows.Add("Nuova", "983", "Giuseppe Social Obvivo", "Polizza Nuova", "Condominio Moschito", "184527M", "Fabbricato(i)", "Via Canalis", True, "18/09/2020", "Annuale", "18/09/2021", "€ 700,10", "", icona_nopdf)
                     End If
 
                 End If
@@ -221,15 +221,15 @@ Partial Public Class Tabulato_Titoli
                 If ComboBox4.Text = "Tutti" Or ComboBox4.Text = "Ottobre" Then
 
                     If (ComboBox1.Text = "Tutte" Or ComboBox1.Text = "RDI") And (ComboBox2.Text = "Tutte" Or ComboBox2.Text = "399") And (ComboBox5.Text = "Tutti" Or ComboBox5.Text = "Giuseppe Social Obvivo") Then
-                        .Rows.Add("RDI", "399", "Giuseppe Social Obvivo", "Quietanza", "Rossetti Paolo", "01000PN", "Autovettura", "TG289GC", True, "01/10/2020", "Annuale", "01/10/2021", "€ 1.250,00", "", importo_nopdf)
+                        .Rows.Add("RDI", "399", "Giuseppe Social Obvivo", "Quietanza", "Rossetti Paolo", "01000PN", "Autovettura", "TG289GC", True, "01/10/2020", "Annuale", "01/10/2021", "€ 1.250,00", "", icona_nopdf)
                     End If
 
                     If (ComboBox1.Text = "Tutte" Or ComboBox1.Text = "ARIX") And (ComboBox2.Text = "Tutte" Or ComboBox2.Text = "751") And (ComboBox5.Text = "Tutti" Or ComboBox5.Text = "Giuseppe Group S.R.L.") Then
-                        .Rows.Add("ARIX", "751", "Giuseppe Group S.R.L.", "Polizza Nuova", "Neroni Stefano", "MN104.590", "Autocarro", "FB785OO", True, "15/10/2020", "Annuale", "15/10/2021", "€ 510,50", "", importo_nopdf)
+                        .Rows.Add("ARIX", "751", "Giuseppe Group S.R.L.", "Polizza Nuova", "Neroni Stefano", "MN104.590", "Autocarro", "FB785OO", True, "15/10/2020", "Annuale", "15/10/2021", "€ 510,50", "", icona_nopdf)
                     End If
 
                     If (ComboBox1.Text = "Tutte" Or ComboBox1.Text = "Nuova") And (ComboBox2.Text = "Tutte" Or ComboBox2.Text = "983") And (ComboBox5.Text = "Tutti" Or ComboBox5.Text = "Giuseppe Social Obvivo") Then
-                        .Rows.Add("Nuova", "983", "Giuseppe Social Obvivo", "Quietanza", "Canterino Michele", "10.251.013", "Motorino", "TA39900", False, "21/10/2020", "Semestrale", "21/04/2021", "€ 315,00", "", importo_pdf)
+                        .Rows.Add("Nuova", "983", "Giuseppe Social Obvivo", "Quietanza", "Canterino Michele", "10.251.013", "Motorino", "TA39900", False, "21/10/2020", "Semestrale", "21/04/2021", "€ 315,00", "", icona_pdf)
                     End If
 
                 End If
@@ -386,12 +386,12 @@ Partial Public Class Tabulato_Titoli
         Totale_Netto.Text = "Totale Provvigioni Nette: " & "" & "" & "€ " & "" & ris5
 
 
-        Dim auu As String
+        Dim totale_titoli As String
         ' Count - 1 leaves out the new-row placeholder. Only the text before the first comma is
         ' shown, so any decimal part returned is dropped.
-        auu = sistema_importo(DataGridView1.Rows.Count - 1)
+        totale_titoli = sistema_importo(DataGridView1.Rows.Count - 1)
         Dim arr6 As String()
-        arr6 = auu.Split(",")
+        arr6 = totale_titoli.Split(",")
         NumeroTitoli.Text = "Totale Numero Titoli: " & arr6(0)
 
 

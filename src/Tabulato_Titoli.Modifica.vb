@@ -302,61 +302,61 @@ Partial Public Class Tabulato_Titoli
     ''' is Aqua. This must run before ripristina_panel1, which clears those markers.
     ''' </summary>
     Private Sub SalvaModifiche_Click(sender As Object, e As EventArgs) Handles SalvaModifiche.Click
-        Dim cella As Integer
-        cella = DataGridView1.CurrentRow.Index
+        Dim riga As Integer
+        riga = DataGridView1.CurrentRow.Index
         ' When the current row is the grid's last row, a blank row is added. The edit then goes to
         ' index Count - 2, so the last row stays last.
         If DataGridView1.CurrentRow.Index = (DataGridView1.Rows.Count - 1) Then
             DataGridView1.Rows.Add("", "", "", "", "", "")
-            cella = DataGridView1.Rows.Count - 2
+            riga = DataGridView1.Rows.Count - 2
         End If
 
         ' Column map used below: 0 Compagnia, 1 Agenzia, 2 Intermediario, 3 Tipo_Titolo, 4
         ' Contraente, 5 Numero_Polizza, 6 BeneAssicurato, 7 IdBeneAssicurato, 8 ScadenzaContratto,
         ' 9 ScadenzaRata, 10 Frazionamento, 11 ScadenzaContrattuale, 12 Premio, 13 Note, 15
         ' Incassata, 16 RestituitainAgenzia, 17 Stornata, 18 MotivoNonIncassabile.
-        If Tipo_Titolo1.Visible Then DataGridView1.Rows(cella).Cells(3).Value = Tipo_Titolo1.Text
-        If Compagnia1.Visible Then DataGridView1.Rows(cella).Cells(0).Value = Compagnia1.Text
-        If Agenzia1.Visible Then DataGridView1.Rows(cella).Cells(1).Value = Agenzia1.Text
-        If Agenzia2.BackColor = Color.Aqua Then DataGridView1.Rows(cella).Cells(1).Value = Agenzia2.Text
-        If Numero_Polizza1.BackColor = Color.Yellow Then DataGridView1.Rows(cella).Cells(5).Value = Numero_Polizza1.Text
-        If Contraente1.BackColor = Color.Yellow Then DataGridView1.Rows(cella).Cells(4).Value = Contraente1.Text
+        If Tipo_Titolo1.Visible Then DataGridView1.Rows(riga).Cells(3).Value = Tipo_Titolo1.Text
+        If Compagnia1.Visible Then DataGridView1.Rows(riga).Cells(0).Value = Compagnia1.Text
+        If Agenzia1.Visible Then DataGridView1.Rows(riga).Cells(1).Value = Agenzia1.Text
+        If Agenzia2.BackColor = Color.Aqua Then DataGridView1.Rows(riga).Cells(1).Value = Agenzia2.Text
+        If Numero_Polizza1.BackColor = Color.Yellow Then DataGridView1.Rows(riga).Cells(5).Value = Numero_Polizza1.Text
+        If Contraente1.BackColor = Color.Yellow Then DataGridView1.Rows(riga).Cells(4).Value = Contraente1.Text
         Dim scadenza_rata1 As String
         scadenza_rata1 = ScadenzaRata1.Value
         ' Converting the picker's Date to String follows the current culture, and the first ten
         ' characters keep only the date part. With a dd/MM/yyyy culture the time after the date is
         ' dropped. The string must have at least ten characters.
-        If ScadenzaRata1.Visible Then DataGridView1.Rows(cella).Cells(9).Value = (scadenza_rata1(0) & scadenza_rata1(1) & scadenza_rata1(2) & scadenza_rata1(3) & scadenza_rata1(4) & scadenza_rata1(5) & scadenza_rata1(6) & scadenza_rata1(7) & scadenza_rata1(8) & scadenza_rata1(9))
+        If ScadenzaRata1.Visible Then DataGridView1.Rows(riga).Cells(9).Value = (scadenza_rata1(0) & scadenza_rata1(1) & scadenza_rata1(2) & scadenza_rata1(3) & scadenza_rata1(4) & scadenza_rata1(5) & scadenza_rata1(6) & scadenza_rata1(7) & scadenza_rata1(8) & scadenza_rata1(9))
         If ScadenzaContratto1.Visible Then
             ' Column 8 holds a Boolean. Only the exact text "Si" gives True; empty or any other
             ' text gives False.
             If ScadenzaContratto1.Text = "Si" Then
-                DataGridView1.Rows(cella).Cells(8).Value = True
+                DataGridView1.Rows(riga).Cells(8).Value = True
             Else
-                DataGridView1.Rows(cella).Cells(8).Value = False
+                DataGridView1.Rows(riga).Cells(8).Value = False
             End If
         End If
-        If Premio1.BackColor = Color.Yellow Then DataGridView1.Rows(cella).Cells(12).Value = Premio1.Text
+        If Premio1.BackColor = Color.Yellow Then DataGridView1.Rows(riga).Cells(12).Value = Premio1.Text
         Dim incassati_il As String
         incassati_il = Incassata1.Value
-        If Incassata1.Visible Then DataGridView1.Rows(cella).Cells(15).Value = (incassati_il(0) & incassati_il(1) & incassati_il(2) & incassati_il(3) & incassati_il(4) & incassati_il(5) & incassati_il(6) & incassati_il(7) & incassati_il(8) & incassati_il(9))
+        If Incassata1.Visible Then DataGridView1.Rows(riga).Cells(15).Value = (incassati_il(0) & incassati_il(1) & incassati_il(2) & incassati_il(3) & incassati_il(4) & incassati_il(5) & incassati_il(6) & incassati_il(7) & incassati_il(8) & incassati_il(9))
         Dim stornata_il As String
         stornata_il = Stornata1.Value
         ' Stornata goes to column 17 and RestituitainAgenzia to column 16, which is the reverse of
         ' the order on screen.
-        If Stornata1.Visible Then DataGridView1.Rows(cella).Cells(17).Value = (stornata_il(0) & stornata_il(1) & stornata_il(2) & stornata_il(3) & stornata_il(4) & stornata_il(5) & stornata_il(6) & stornata_il(7) & stornata_il(8) & stornata_il(9))
-        Dim resittuita_il As String
-        resittuita_il = RestituitainAgenzia1.Value
-        If RestituitainAgenzia1.Visible Then DataGridView1.Rows(cella).Cells(16).Value = (resittuita_il(0) & resittuita_il(1) & resittuita_il(2) & resittuita_il(3) & resittuita_il(4) & resittuita_il(5) & resittuita_il(6) & resittuita_il(7) & resittuita_il(8) & resittuita_il(9))
-        If MotivoNonIncassabile1.Visible Then DataGridView1.Rows(cella).Cells(18).Value = MotivoNonIncassabile1.Text
-        If BeneAssicurato1.Visible Then DataGridView1.Rows(cella).Cells(6).Value = BeneAssicurato1.Text
-        If IdBeneAssicurato1.BackColor = Color.Yellow Then DataGridView1.Rows(cella).Cells(7).Value = IdBeneAssicurato1.Text
-        If Frazionamento1.Visible Then DataGridView1.Rows(cella).Cells(10).Value = Frazionamento1.Text
+        If Stornata1.Visible Then DataGridView1.Rows(riga).Cells(17).Value = (stornata_il(0) & stornata_il(1) & stornata_il(2) & stornata_il(3) & stornata_il(4) & stornata_il(5) & stornata_il(6) & stornata_il(7) & stornata_il(8) & stornata_il(9))
+        Dim restituita_il As String
+        restituita_il = RestituitainAgenzia1.Value
+        If RestituitainAgenzia1.Visible Then DataGridView1.Rows(riga).Cells(16).Value = (restituita_il(0) & restituita_il(1) & restituita_il(2) & restituita_il(3) & restituita_il(4) & restituita_il(5) & restituita_il(6) & restituita_il(7) & restituita_il(8) & restituita_il(9))
+        If MotivoNonIncassabile1.Visible Then DataGridView1.Rows(riga).Cells(18).Value = MotivoNonIncassabile1.Text
+        If BeneAssicurato1.Visible Then DataGridView1.Rows(riga).Cells(6).Value = BeneAssicurato1.Text
+        If IdBeneAssicurato1.BackColor = Color.Yellow Then DataGridView1.Rows(riga).Cells(7).Value = IdBeneAssicurato1.Text
+        If Frazionamento1.Visible Then DataGridView1.Rows(riga).Cells(10).Value = Frazionamento1.Text
         Dim scadenza_cont As String
         scadenza_cont = ScadenzaContrattuale1.Value
-        If ScadenzaContrattuale1.Visible Then DataGridView1.Rows(cella).Cells(11).Value = (scadenza_cont(0) & scadenza_cont(1) & scadenza_cont(2) & scadenza_cont(3) & scadenza_cont(4) & scadenza_cont(5) & scadenza_cont(6) & scadenza_cont(7) & scadenza_cont(8) & scadenza_cont(9))
-        If Intermediario1.Visible Then DataGridView1.Rows(cella).Cells(2).Value = Intermediario1.Text
-        If Note1.BackColor = Color.Yellow Then DataGridView1.Rows(cella).Cells(13).Value = Note1.Text
+        If ScadenzaContrattuale1.Visible Then DataGridView1.Rows(riga).Cells(11).Value = (scadenza_cont(0) & scadenza_cont(1) & scadenza_cont(2) & scadenza_cont(3) & scadenza_cont(4) & scadenza_cont(5) & scadenza_cont(6) & scadenza_cont(7) & scadenza_cont(8) & scadenza_cont(9))
+        If Intermediario1.Visible Then DataGridView1.Rows(riga).Cells(2).Value = Intermediario1.Text
+        If Note1.BackColor = Color.Yellow Then DataGridView1.Rows(riga).Cells(13).Value = Note1.Text
 
         ripristina_panel1()
     End Sub
