@@ -16,7 +16,7 @@ Public Class AutoPresentazione
     Private completato As Integer = 0
 
     Private Sub AutoPresentazione_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        TextBox1.Text = (testo(0) + vbCrLf + vbCrLf + testo(12))
+        TextBox1.Text = testo(0) + vbCrLf + vbCrLf + testo(12)
 
         ' Stopping right after setting the URL keeps the music from starting on its own; it plays
         ' only from Button1.
@@ -131,16 +131,16 @@ Public Class AutoPresentazione
     Private Sub Musica_CheckedChanged(sender As Object, e As EventArgs) Handles Musica.CheckedChanged
         If Musica.Checked = True Then
             AxWindowsMediaPlayer1.Visible = True
-            TextBox1.Text = (testo(0))
+            TextBox1.Text = testo(0)
         Else
             AxWindowsMediaPlayer1.Ctlcontrols.stop()
             AxWindowsMediaPlayer1.Visible = False
-            TextBox1.Text = (testo(1))
+            TextBox1.Text = testo(1)
         End If
     End Sub
 
     Private Function testo(valore As Object)
-        Dim ora As Integer = DateTime.Now.Hour.ToString
+        Dim ora As Integer = DateTime.Now.Hour
         Dim saluto As String
 
         ' The four ranges cover hours 0 to 23, so the greeting is always set.
@@ -216,7 +216,7 @@ vbCrLf +
                 lettere_da_leggere += 1
             End While
 
-            parole = (provvisoria)
+            parole = provvisoria
             TextBox1.AppendText("")
             ' Reaching the end sets the flag, so the next SpeakCompleted finishes the run instead
             ' of reading again.

@@ -17,12 +17,11 @@ Public Class Menu1
 
 
     Private Sub Menu1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim y As Integer = Me.Width
         ' The login form is only hidden here, not closed. It is closed when this menu closes.
         Accesso.Visible = False
         ' Docks the bar at the top right, 5 pixels down. For example, a 1920-pixel working area
         ' and a 937-pixel form give X = 983.
-        Me.Location = New Point(larghezza_schermo - y, 5)
+        Me.Location = New Point(larghezza_schermo - Me.Width, 5)
 
         'Impostazioni utente: gestione dell'interfaccia applicativa per Profilo 1 (Dipendente1)
         If (login = "Dipendente1") Then 'Solo ed esclusivamente per il Dipendente 1 rimuovere quanto qui presente.
@@ -101,7 +100,7 @@ Public Class Menu1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Button1.Text = ">>" Then
             memory_x_form = Me.Width
-            Me.Size = New Point(Button1.Size.Width, Me.Size.Height)
+            Me.Size = New Size(Button1.Size.Width, Me.Size.Height)
             ' The button text is the only record of the collapsed state, so both branches above
             ' depend on it staying exactly ">>" or "<<".
             Button1.Text = "<<"
@@ -110,7 +109,7 @@ Public Class Menu1
             ' caption on expand.
             Me.Text = "Obvivo"
         Else
-            Me.Size = New Point(memory_x_form, Me.Size.Height)
+            Me.Size = New Size(memory_x_form, Me.Size.Height)
             Button1.Text = ">>"
             Gestione.Visible = True
             titolo_log()

@@ -13,7 +13,7 @@ Public Class Scadenza_Sospensioni
 
             ' Growing the window to this height reveals Panel1, which starts at the bottom edge of
             ' the initial 216-pixel client area.
-            Me.Size = New Point(700, 463)
+            Me.Size = New Size(700, 463)
 
             With Me.DataGridView1
 
@@ -41,8 +41,8 @@ Public Class Scadenza_Sospensioni
                 .CurrentCell.Style.SelectionBackColor = Color.Black
                 .CurrentCell.Style.SelectionForeColor = Color.White
 
-                Me.memory_row_color = Int(.CurrentRow.Index.ToString)
-                Me.memory_cell_color = Int(.CurrentCell.ColumnIndex.ToString)
+                Me.memory_row_color = .CurrentRow.Index
+                Me.memory_cell_color = .CurrentCell.ColumnIndex
 
                 With .CurrentRow
 
@@ -158,7 +158,7 @@ Public Class Scadenza_Sospensioni
     Private Sub Scadenza_Sospensioni_Closed(sender As Object, e As EventArgs) Handles Me.Closed
 
         ' Returns the window to its compact height, leaving the contact panel out of view.
-        Me.Size = New Point(700, 255)
+        Me.Size = New Size(700, 255)
 
     End Sub
 

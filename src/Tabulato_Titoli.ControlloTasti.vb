@@ -54,7 +54,7 @@ Partial Public Class Tabulato_Titoli
 
                 For i = 0 To premio_suddiviso_punti.Length - 1
 
-                    premio_totale = premio_totale & Trim(premio_suddiviso_punti(i).ToString)
+                    premio_totale = premio_totale & Trim(premio_suddiviso_punti(i))
 
                 Next
 

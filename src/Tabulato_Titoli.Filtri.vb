@@ -264,10 +264,8 @@ Partial Public Class Tabulato_Titoli
     ''' </summary>
     Private Sub DataGridView1_DefaultValuesNeeded(sender As Object, e As DataGridViewRowEventArgs) Handles DataGridView1.DefaultValuesNeeded
 
-        Dim DefaultValue_4 As Image = My.Resources.nopdf
-
         ' Column 14 is the image column that dati_di_prova fills with pdf/nopdf.
-        e.Row.Cells(14).Value = DefaultValue_4
+        e.Row.Cells(14).Value = My.Resources.nopdf
 
     End Sub
 
@@ -325,16 +323,16 @@ Partial Public Class Tabulato_Titoli
                 ' skip the empty new-row placeholder.
                 arr = .Rows(ctr).Cells(12).Value.ToString.Split("€")
 
-                If CStr(arr(1).ToString).IndexOf(".") > -1 Then
+                If arr(1).IndexOf(".") > -1 Then
                     arr1 = arr(1).Split(".")
                     ctr1 = 0
                     ris = ""
                     Do While ctr1 < arr1.Length
-                        ris = ris & arr1(ctr1).ToString
+                        ris = ris & arr1(ctr1)
                         ctr1 = ctr1 + 1
                     Loop
                 Else
-                    ris = arr(1).ToString
+                    ris = arr(1)
                 End If
 
                 sum1 = sum1 + Convert.ToDouble(ris)
@@ -343,7 +341,7 @@ Partial Public Class Tabulato_Titoli
 
         ris1 = sistema_importo(sum1.ToString)
 
-        Totale_Premio.Text = "Totale Premi: " & "" & "" & "€ " & "" & ris1
+        Totale_Premio.Text = "Totale Premi: € " & ris1
 
         'Calcolo Provvigioni Previste
         Dim sum2 As Double
@@ -352,7 +350,7 @@ Partial Public Class Tabulato_Titoli
         sum2 = Math.Round(((sum1 / 1.23) * 8.5) / 100, 2)
         ris2 = sistema_importo(sum2.ToString)
 
-        Provvigioni_Previste.Text = "Provvigioni Lorde Previste: " & "" & "" & "€ " & "" & ris2
+        Provvigioni_Previste.Text = "Provvigioni Lorde Previste: € " & ris2
 
         'Calcolo provvigioni da elargire Subagenti
         Dim sum3 As Double
@@ -362,7 +360,7 @@ Partial Public Class Tabulato_Titoli
         ris3 = sistema_importo(sum3.ToString)
 
         'Provvigioni da elargire Subagenti
-        Provvigioni_Subagenti.Text = "Provvigioni da Elargire agli Intermediari: " & "" & "" & "€ " & "" & ris3
+        Provvigioni_Subagenti.Text = "Provvigioni da Elargire agli Intermediari: € " & ris3
 
         'Calcolo ritenuta d'acconto
         Dim sum4 As Double
@@ -372,7 +370,7 @@ Partial Public Class Tabulato_Titoli
         ris4 = sistema_importo(sum4.ToString)
 
         'Provvigioni ritenuta d'acconto da elargire
-        Ritenuta_d_acconto.Text = "Totale ritenute d'acconto previste: " & "" & "" & "€ " & "" & ris4
+        Ritenuta_d_acconto.Text = "Totale ritenute d'acconto previste: € " & ris4
 
 
         Dim sum5 As Double
@@ -383,7 +381,7 @@ Partial Public Class Tabulato_Titoli
         Dim ris5 As String
         ris5 = sistema_importo(sum5.ToString)
 
-        Totale_Netto.Text = "Totale Provvigioni Nette: " & "" & "" & "€ " & "" & ris5
+        Totale_Netto.Text = "Totale Provvigioni Nette: € " & ris5
 
 
         Dim totale_titoli As String

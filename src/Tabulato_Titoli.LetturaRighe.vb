@@ -10,8 +10,7 @@ Partial Public Class Tabulato_Titoli
     ''' Reads one grid row aloud. Meaning is tied to fixed column positions 0 to 18, so reordering
     ''' grid columns changes what is spoken. Indexes at or beyond the row count are ignored.
     ''' </summary>
-    Private Sub righe_da_leggere(ByVal numero_riga)
-        Dim riga As Integer = numero_riga
+    Private Sub righe_da_leggere(ByVal riga As Integer)
 
         If riga < DataGridView1.Rows.Count Then
 
@@ -100,8 +99,8 @@ Partial Public Class Tabulato_Titoli
                 ' Day and month go to leggimese_data with the preposition, and year goes to
                 ' leggianno_data.
                 parole_data_scadenza = DataGridView1.Rows(riga).Cells(9).Value.ToString.Split("/")
-                mese_lettura = leggimese_data(parole_data_scadenza(0).ToString, parole_data_scadenza(1).ToString, "il")
-                anno_lettura = leggianno_data(parole_data_scadenza(2).ToString)
+                mese_lettura = leggimese_data(parole_data_scadenza(0), parole_data_scadenza(1), "il")
+                anno_lettura = leggianno_data(parole_data_scadenza(2))
                 scadenza_rata = "la rata scade:" & mese_lettura & anno_lettura
             End If
 
@@ -114,8 +113,8 @@ Partial Public Class Tabulato_Titoli
             Dim scadenza_rata_futura As String
             If DataGridView1.Rows(riga).Cells(11).Value.ToString <> "" Then
                 parole_data_scadenza = DataGridView1.Rows(riga).Cells(11).Value.ToString.Split("/")
-                mese_lettura = leggimese_data(parole_data_scadenza(0).ToString, parole_data_scadenza(1).ToString, "il")
-                anno_lettura = leggianno_data(parole_data_scadenza(2).ToString)
+                mese_lettura = leggimese_data(parole_data_scadenza(0), parole_data_scadenza(1), "il")
+                anno_lettura = leggianno_data(parole_data_scadenza(2))
                 scadenza_rata_futura = "la rata futura scadrà:" & mese_lettura & anno_lettura
             End If
 
@@ -137,21 +136,21 @@ Partial Public Class Tabulato_Titoli
             If DataGridView1.Rows(riga).Cells(15).Value <> "" And DataGridView1.Rows(riga).Cells(17).Value = "" Then
                 'E' MANCANTE DATA STORNO
                 parole_data_scadenza = DataGridView1.Rows(riga).Cells(15).Value.ToString.Split("/")
-                mese_lettura = leggimese_data(parole_data_scadenza(0).ToString, parole_data_scadenza(1).ToString, "il")
-                anno_lettura = leggianno_data(parole_data_scadenza(2).ToString)
+                mese_lettura = leggimese_data(parole_data_scadenza(0), parole_data_scadenza(1), "il")
+                anno_lettura = leggianno_data(parole_data_scadenza(2))
                 stato_del_titolo = "il titolo è stato incassato:" & mese_lettura & anno_lettura
             ElseIf DataGridView1.Rows(riga).Cells(15).Value = "" And DataGridView1.Rows(riga).Cells(17).Value <> "" Then
                 'è MANCANTE DATA INCASSO
                 parole_data_scadenza = DataGridView1.Rows(riga).Cells(17).Value.ToString.Split("/")
-                mese_lettura = leggimese_data(parole_data_scadenza(0).ToString, parole_data_scadenza(1).ToString, "il")
-                anno_lettura = leggianno_data(parole_data_scadenza(2).ToString)
+                mese_lettura = leggimese_data(parole_data_scadenza(0), parole_data_scadenza(1), "il")
+                anno_lettura = leggianno_data(parole_data_scadenza(2))
                 stato_del_titolo = "il titolo è stato stornato:" & mese_lettura & anno_lettura
             ElseIf DataGridView1.Rows(riga).Cells(15).Value = "" And DataGridView1.Rows(riga).Cells(17).Value = "" Then
                 'AMBEDUE MANCANTI
                 If DataGridView1.Rows(riga).Cells(16).Value <> "" Then
                     parole_data_scadenza = DataGridView1.Rows(riga).Cells(16).Value.ToString.Split("/")
-                    mese_lettura = leggimese_data(parole_data_scadenza(0).ToString, parole_data_scadenza(1).ToString, "dal")
-                    anno_lettura = leggianno_data(parole_data_scadenza(2).ToString)
+                    mese_lettura = leggimese_data(parole_data_scadenza(0), parole_data_scadenza(1), "dal")
+                    anno_lettura = leggianno_data(parole_data_scadenza(2))
                     stato_del_titolo = "il titolo non è stato ancora né incassato né stornato e si trova in agenzia:" & mese_lettura & anno_lettura
                 Else
                     ' Cell 2 equal to "Agenzia" means no intermediary holds the item, so the
@@ -170,29 +169,29 @@ Partial Public Class Tabulato_Titoli
                 ' with CInt. A later collection date than reversal date means it was reversed
                 ' first.
                 If data1.Length = 3 And data2.Length = 3 Then
-                    If CInt(data1(2).ToString) > CInt(data2(2).ToString) Then
+                    If CInt(data1(2)) > CInt(data2(2)) Then
                         'PRIMA USCITO POI INCASSATO
                         stato_del_titolo = "il titolo è stato prima stornato e successivamento incassato"
-                    ElseIf CInt(data1(2).ToString) < CInt(data2(2).ToString) Then
+                    ElseIf CInt(data1(2)) < CInt(data2(2)) Then
                         'PRIMA INCASSATO POI USCITO
                         stato_del_titolo = "il titolo è stato prima incassato e successivamento stornato"
-                    ElseIf CInt(data1(2).ToString) = CInt(data2(2).ToString) Then
+                    ElseIf CInt(data1(2)) = CInt(data2(2)) Then
                         'STESSO ANNO
-                        If CInt(data1(1).ToString) > CInt(data2(1).ToString) Then
+                        If CInt(data1(1)) > CInt(data2(1)) Then
                             'PRIMA USCITO POI INCASSATO
                             stato_del_titolo = "il titolo è stato prima stornato e successivamento incassato"
-                        ElseIf CInt(data1(1).ToString) < CInt(data2(1).ToString) Then
+                        ElseIf CInt(data1(1)) < CInt(data2(1)) Then
                             'PRIMA INCASSATO POI USCITO
                             stato_del_titolo = "il titolo è stato prima incassato e successivamento stornato"
-                        ElseIf CInt(data1(1).ToString) = CInt(data2(1).ToString) Then
+                        ElseIf CInt(data1(1)) = CInt(data2(1)) Then
                             ' STESSO GIORNO E MESE
-                            If CInt(data1(0).ToString) > CInt(data2(0).ToString) Then
+                            If CInt(data1(0)) > CInt(data2(0)) Then
                                 'PRIMA USCITO POI INCASSATO
                                 stato_del_titolo = "il titolo è stato prima stornato e successivamento incassato"
-                            ElseIf CInt(data1(0).ToString) < CInt(data2(0).ToString) Then
+                            ElseIf CInt(data1(0)) < CInt(data2(0)) Then
                                 'PRIMA INCASSATO POI USCITO
                                 stato_del_titolo = "il titolo è stato prima incassato e successivamento stornato"
-                            ElseIf CInt(data1(0).ToString) = CInt(data2(0).ToString) Then
+                            ElseIf CInt(data1(0)) = CInt(data2(0)) Then
                                 'NELLO STESSO GIORNO E MESE E ANNO
                                 stato_del_titolo = "il titolo è stato contestualmente incassato e poi stornato"
                             End If
@@ -205,21 +204,21 @@ Partial Public Class Tabulato_Titoli
                 ' Whatever order was found above, both dates are always appended, collection first
                 ' and reversal second.
                 parole_data_scadenza = DataGridView1.Rows(riga).Cells(15).Value.ToString.Split("/")
-                mese_lettura = leggimese_data(parole_data_scadenza(0).ToString, parole_data_scadenza(1).ToString, "il")
-                anno_lettura = leggianno_data(parole_data_scadenza(2).ToString)
+                mese_lettura = leggimese_data(parole_data_scadenza(0), parole_data_scadenza(1), "il")
+                anno_lettura = leggianno_data(parole_data_scadenza(2))
                 stato_del_titolo = stato_del_titolo & " e precisamente è stato incassato:" & mese_lettura & anno_lettura
 
                 parole_data_scadenza = DataGridView1.Rows(riga).Cells(17).Value.ToString.Split("/")
-                mese_lettura = leggimese_data(parole_data_scadenza(0).ToString, parole_data_scadenza(1).ToString, "il")
-                anno_lettura = leggianno_data(parole_data_scadenza(2).ToString)
+                mese_lettura = leggimese_data(parole_data_scadenza(0), parole_data_scadenza(1), "il")
+                anno_lettura = leggianno_data(parole_data_scadenza(2))
                 stato_del_titolo = stato_del_titolo & " ed è stato stornato:" & mese_lettura & anno_lettura
 
                 ' The return date uses "dal" instead of "il". Cell 2 decides whether it reads as
                 ' kept in the agency or returned by the intermediary.
                 If DataGridView1.Rows(riga).Cells(16).Value <> "" Then
                     parole_data_scadenza = DataGridView1.Rows(riga).Cells(16).Value.ToString.Split("/")
-                    mese_lettura = leggimese_data(parole_data_scadenza(0).ToString, parole_data_scadenza(1).ToString, "dal")
-                    anno_lettura = leggianno_data(parole_data_scadenza(2).ToString)
+                    mese_lettura = leggimese_data(parole_data_scadenza(0), parole_data_scadenza(1), "dal")
+                    anno_lettura = leggianno_data(parole_data_scadenza(2))
                     If CStr(DataGridView1.Rows(riga).Cells(2).Value) = "Agenzia" Then
                         stato_del_titolo = stato_del_titolo & " ed è rimasto in agenzia:" & mese_lettura & anno_lettura
                     Else
@@ -259,30 +258,30 @@ Partial Public Class Tabulato_Titoli
         parole = valore.ToString.Split(",")
         ' Cents from 00 to 09 are spelled out so the leading zero is not read aloud. Other cents
         ' are passed through as digits.
-        If parole(1).ToString = "00" Then
+        If parole(1) = "00" Then
             centesimo = "e zero centesimi"
-        ElseIf parole(1).ToString = "01" Then
+        ElseIf parole(1) = "01" Then
             centesimo = "e un centesimo"
-        ElseIf parole(1).ToString = "02" Then
+        ElseIf parole(1) = "02" Then
             centesimo = "e due centesimi"
-        ElseIf parole(1).ToString = "03" Then
+        ElseIf parole(1) = "03" Then
             centesimo = "e tre centesimi"
-        ElseIf parole(1).ToString = "04" Then
+        ElseIf parole(1) = "04" Then
             centesimo = "e quattro centesimi"
-        ElseIf parole(1).ToString = "05" Then
+        ElseIf parole(1) = "05" Then
             centesimo = "e cinque centesimi"
-        ElseIf parole(1).ToString = "06" Then
+        ElseIf parole(1) = "06" Then
             centesimo = "e sei centesimi"
-        ElseIf parole(1).ToString = "07" Then
+        ElseIf parole(1) = "07" Then
             centesimo = "e sette centesimi"
-        ElseIf parole(1).ToString = "08" Then
+        ElseIf parole(1) = "08" Then
             centesimo = "e otto centesimi"
-        ElseIf parole(1).ToString = "09" Then
+        ElseIf parole(1) = "09" Then
             centesimo = "e nove centesimi"
         Else
-            centesimo = " e " & parole(1).ToString & "centesimi"
+            centesimo = " e " & parole(1) & "centesimi"
         End If
-        Return parole(0).ToString & centesimo
+        Return parole(0) & centesimo
     End Function
 #End Region
 

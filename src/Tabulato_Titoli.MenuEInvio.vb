@@ -15,12 +15,12 @@ Partial Public Class Tabulato_Titoli
         ' text up to the next one are kept.
         If valore.ToString.IndexOf(",") > -1 Then
             Dim vetimp() As String = valore.ToString.Split(",")
-            ris1 = vetimp(0).ToString
-            ris2 = vetimp(1).ToString
+            ris1 = vetimp(0)
+            ris2 = vetimp(1)
         ElseIf valore.ToString.IndexOf(".") > -1 Then
             Dim vetimp() As String = valore.ToString.Split(".")
-            ris1 = vetimp(0).ToString
-            ris2 = vetimp(1).ToString
+            ris1 = vetimp(0)
+            ris2 = vetimp(1)
         Else
             ris1 = valore.ToString
             ris2 = "00"
