@@ -143,9 +143,9 @@ Public Class Menu1
     End Sub
 
     Private Sub InformazioniToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InformazioniToolStripMenuItem.Click
-        ' Each Chr(13) carriage return starts a new line in the message box; two in a row leave a
+        ' Each vbCr carriage return starts a new line in the message box; two in a row leave a
         ' blank line.
-        MsgBox("Versione Dimostrativa di Obvivo: 3.0" + Chr(13) + Chr(13) + "Progetto e Software ideato e realizzato" + Chr(13) + "da Marco Bianchi", MsgBoxStyle.Information, "Obvivo (Demo)")
+        MsgBox("Versione Dimostrativa di Obvivo: 3.0" + vbCr + vbCr + "Progetto e Software ideato e realizzato" + vbCr + "da Marco Bianchi", MsgBoxStyle.Information, "Obvivo (Demo)")
     End Sub
 
     ''' <summary>

@@ -558,9 +558,9 @@ Partial Public Class Tabulato_Titoli
 
             cont = cont + 1
         End While
-        ' Backspace, character code 8, is not in the list, so it is allowed separately here.
+        ' Backspace is not in the list, so it is allowed separately here.
         ' Without this check the user could not delete characters while typing.
-        If (Asc(e.KeyChar) = 8) Then
+        If (Asc(e.KeyChar) = Keys.Back) Then
 
             flag = 0
 
