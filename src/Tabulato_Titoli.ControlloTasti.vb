@@ -1,9 +1,4 @@
-Imports System.Data.SqlClient
-Imports System.Windows.Forms.DataGridView
-Imports Microsoft.SqlServer.Server
-Imports System.CodeDom
 Partial Public Class Tabulato_Titoli
-    Inherits System.Windows.Forms.Form
 
 
 #Region "Controllo del Premio"

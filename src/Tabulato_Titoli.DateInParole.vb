@@ -1,5 +1,4 @@
 Partial Public Class Tabulato_Titoli
-    Inherits Form
 
     ''' <summary>
     ''' Spells a day and a month as Italian words, prefixed by the article chosen from articolo. The

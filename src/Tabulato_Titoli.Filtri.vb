@@ -1,5 +1,4 @@
 Partial Public Class Tabulato_Titoli
-    Inherits System.Windows.Forms.Form
 
     Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox3.SelectedIndexChanged
 

@@ -1,9 +1,4 @@
-Imports System.Data.OleDb
-Imports System.Speech.Synthesis
-Imports System.Net.Mail
-
 Partial Public Class Tabulato_Titoli
-    Inherits System.Windows.Forms.Form
 
 #Region "lettura delle righe"
     ''' <summary>

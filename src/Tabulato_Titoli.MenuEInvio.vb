@@ -1,5 +1,4 @@
 Partial Public Class Tabulato_Titoli
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Formats an amount Italian style, with a dot every three integer digits and a comma before

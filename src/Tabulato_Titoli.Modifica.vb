@@ -1,8 +1,5 @@
-Imports System.Data.OleDb
-Imports Microsoft.VisualBasic.Logging
 Imports System.Speech.Synthesis
 Partial Public Class Tabulato_Titoli
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Overlay editing: the read-only TextBox (suffix 2) is hidden and its editor (suffix 1) is
